@@ -1,0 +1,26 @@
+Public Class StartTests
+
+    <Fact>
+    Public Sub StartShowsTheTermsAndAcceptingThemOpensTheBoard()
+        NewFolder()
+        Dim terms As String = Nothing
+        Using WhenShown(Of EULA)(Sub(d)
+                                     terms = d.RichTextBox1.Text
+                                     Accept(d)
+                                 End Sub)
+            Using first As New Form1
+                first.Show()
+            End Using
+        End Using
+        Assert.Contains("TERMS OF USE", terms)
+        Assert.Equal({"I accept the conditions."}, File.ReadAllLines("Acceptance.txt"))
+
+        Using board As New Form1
+            board.Show()
+            board.Button1.PerformClick()
+            Dim dealt = String.Concat(board.Controls.OfType(Of TextBox)().Where(Function(b) b.Name Like "Box*").Select(Function(b) b.Text).OrderBy(Function(c) c))
+            Assert.Equal(String.Concat("ABCDEFGHIJKLMNOPQRSTUVWXYZ0123456789 .".OrderBy(Function(c) c)), dealt)
+        End Using
+    End Sub
+
+End Class
