@@ -1,8 +1,14 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Drives the program as a user would: each test starts in a fresh folder holding the program's
 ''' .rtf files, and a modal dialog is answered from a timer that ticks inside its message loop.
 ''' </summary>
 Module Harness
+
+    Public Const Characters As String = "ABCDEFGHIJKLMNOPQRSTUVWXYZ0123456789 ."
+    ''' <summary>The marker's home spot.</summary>
+    Public ReadOnly Home As New Point(288, 176)
 
     Sub NewFolder()
         Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
@@ -49,5 +55,40 @@ Module Harness
         End Using
         Return board
     End Function
+
+    Function Box(ByVal board As Form1, ByVal number As Integer) As TextBox
+        Return CType(board.Controls("Box" & number), TextBox)
+    End Function
+
+    ''' <summary>
+    ''' The characters of the 38 letter boxes, sorted.
+    ''' </summary>
+    Function Dealt(ByVal board As Form1) As String
+        Return String.Concat(Enumerable.Range(1, 38).Select(Function(n) Box(board, n).Text).OrderBy(Function(c) c))
+    End Function
+
+    ''' <summary>
+    ''' Raises a control's mouse or click event as the user's hover, click or wheel would.
+    ''' </summary>
+    Sub Raise(ByVal target As Control, ByVal onEvent As String, ByVal e As EventArgs)
+        target.GetType().GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {e})
+    End Sub
+
+    ''' <summary>
+    ''' Puts the marker's centre on the point x, y.
+    ''' </summary>
+    Sub PlaceMarker(ByVal board As Form1, ByVal x As Integer, ByVal y As Integer)
+        board.Heart.Location = New Point(x - board.Heart.Width \ 2, y - board.Heart.Height \ 2)
+    End Sub
+
+    ''' <summary>
+    ''' Repeats check until Display holds text, at most tries times.
+    ''' </summary>
+    Sub CheckUntilPicked(ByVal board As Form1, ByVal check As Action, Optional ByVal tries As Integer = 2000)
+        For i = 1 To tries
+            check()
+            If board.Display.Text <> "" Then Return
+        Next
+    End Sub
 
 End Module

@@ -23,4 +23,21 @@ Public Class StartTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub OtherTextInAcceptanceTxtShowsTheTermsAgainAndAcceptingRewritesIt()
+        NewFolder()
+        File.WriteAllText("Acceptance.txt", "I decline the conditions." & vbCrLf)
+        Dim shown = False
+        Using WhenShown(Of EULA)(Sub(d)
+                                     shown = True
+                                     Accept(d)
+                                 End Sub)
+            Using board As New Form1
+                board.Show()
+            End Using
+        End Using
+        Assert.True(shown)
+        Assert.Equal({"I accept the conditions."}, File.ReadAllLines("Acceptance.txt"))
+    End Sub
+
 End Class
