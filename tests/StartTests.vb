@@ -15,11 +15,17 @@ Public Class StartTests
         Assert.Contains("TERMS OF USE", terms)
         Assert.Equal({"I accept the conditions."}, File.ReadAllLines("Acceptance.txt"))
 
-        Using board As New Form1
-            board.Show()
-            board.Button1.PerformClick()
-            Dim dealt = String.Concat(board.Controls.OfType(Of TextBox)().Where(Function(b) b.Name Like "Box*").Select(Function(b) b.Text).OrderBy(Function(c) c))
-            Assert.Equal(String.Concat("ABCDEFGHIJKLMNOPQRSTUVWXYZ0123456789 .".OrderBy(Function(c) c)), dealt)
+        Dim shownAgain = False
+        Using WhenShown(Of EULA)(Sub(d)
+                                     shownAgain = True
+                                     Accept(d)
+                                 End Sub)
+            Using board As New Form1
+                board.Show()
+                Assert.False(shownAgain)
+                board.Button1.PerformClick()
+                Assert.Equal(String.Concat(Characters.OrderBy(Function(c) c)), Dealt(board))
+            End Using
         End Using
     End Sub
 
