@@ -45,14 +45,27 @@ Module Harness
     End Sub
 
     ''' <summary>
+    ''' Shows board, accepting the terms if their dialog opens. Returns the dialog's text, or
+    ''' Nothing when no dialog opened.
+    ''' </summary>
+    Function ShowAcceptingTerms(ByVal board As Form1) As String
+        Dim terms As String = Nothing
+        Using WhenShown(Of EULA)(Sub(d)
+                                     terms = d.RichTextBox1.Text
+                                     Accept(d)
+                                 End Sub)
+            board.Show()
+        End Using
+        Return terms
+    End Function
+
+    ''' <summary>
     ''' The main window as the start opens it in a new folder, with the terms accepted first.
     ''' </summary>
     Function AcceptedBoard() As Form1
         NewFolder()
         Dim board As New Form1
-        Using WhenShown(Of EULA)(AddressOf Accept)
-            board.Show()
-        End Using
+        ShowAcceptingTerms(board)
         Return board
     End Function
 

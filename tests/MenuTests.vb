@@ -3,16 +3,16 @@ Public Class MenuTests
     <Fact>
     Public Sub TheStoryOpensWithItsFileAndReturnCloses()
         Using board = AcceptedBoard()
-            Dim story As String = Nothing
+            Dim text As String = Nothing
             Dim opened As Story = Nothing
             Using WhenShown(Of Story)(Sub(d)
                                           opened = d
-                                          story = d.RichTextBox1.Text
+                                          text = d.RichTextBox1.Text
                                           d.Button1.PerformClick()
                                       End Sub)
                 board.MenuItem1.PerformClick()
             End Using
-            Assert.Contains("THE STORY", story)
+            Assert.Contains("THE STORY", text)
             Assert.False(opened.Visible)
             Assert.Equal("", board.Display.Text)
 
