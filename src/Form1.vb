@@ -289,6 +289,7 @@ L0:     EULA1.RichTextBox1.LoadFile("EULA.rtf")
                 lightoff = 1
                 checkoverlap()
             Case 1
+                Timer1.Enabled = False
                 lightoff = 0
                 Button3.Text = "G"
                 Heart.Left = 288

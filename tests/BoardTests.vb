@@ -66,6 +66,11 @@ Public Class BoardTests
             board.Button3.PerformClick()
             Raise(board.Box1, "OnMouseEnter", EventArgs.Empty)
             Assert.True(board.Timer1.Enabled)
+            ' S while the run goes stops it, so no later tick moves the marker off home.
+            board.Heart.Location = Point.Empty
+            board.Button3.PerformClick()
+            Assert.False(board.Timer1.Enabled)
+            Assert.Equal(Home, board.Heart.Location)
         End Using
     End Sub
 
