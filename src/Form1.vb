@@ -131,9 +131,11 @@ L0:     EULA1.RichTextBox1.LoadFile("EULA.rtf")
             If modifier = 0 Then
                 modifier = Rnd()
             Else
-                ' Str puts a leading space or minus sign before the digits. That first character
-                ' is dropped so only the digits and any decimal point are shuffled.
-                modstring = Str(modifier)
+                ' Written as Str writes it, with a leading space or minus sign before the digits,
+                ' but never in exponent notation, whose E and sign the shuffle would turn into a
+                ' huge or negative value. That first character is dropped so only the digits and
+                ' any decimal point are shuffled.
+                modstring = Format(modifier, " #.######;-#.######")
                 numchar = Len(modstring)
                 modstring = Strings.Right(modstring, numchar - 1)
                 numchar = numchar - 1

@@ -40,6 +40,11 @@ Public Class BoardTests
             board.Display2.Text = "12ab"
             board.Button1.PerformClick()
             Assert.Contains("A", {Box(board, 5).Text, Box(board, 8).Text})
+            ' A small number is shuffled as the digits of .00009, never of 9E-05: 0.9, 0.09 or
+            ' less gives start box 34, 3 or 38.
+            board.Display2.Text = "0.00009"
+            board.Button1.PerformClick()
+            Assert.Contains("A", {Box(board, 34).Text, Box(board, 3).Text, Box(board, 38).Text})
         End Using
     End Sub
 
