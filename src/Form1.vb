@@ -535,25 +535,25 @@ L0:     EULA1.RichTextBox1.LoadFile("EULA.rtf")
     End Sub
 
     ''' <summary>
-    ''' Wired to Button5.MouseEnter. The handlers below follow their Handles clauses: Button6 stores
-    ''' "run", Button7 "hide" and Button4 "laugh".
+    ''' Starts the timer only. The hovers below also store a name for Timer1_Tick, not their own
+    ''' caption: Button6 stores "run", Button7 "hide" and Button4 "laugh".
     ''' </summary>
-    Private Sub Button4_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button5.MouseEnter
+    Private Sub Button5_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button5.MouseEnter
         If lightoff = 1 Then Timer1.Enabled = True
     End Sub
 
 
-    Private Sub Button5_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button6.MouseEnter
+    Private Sub Button6_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button6.MouseEnter
         If lightoff = 1 Then Timer1.Enabled = True
         button = "run"
     End Sub
 
-    Private Sub Button6_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button7.MouseEnter
+    Private Sub Button7_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button7.MouseEnter
         If lightoff = 1 Then Timer1.Enabled = True
         button = "hide"
     End Sub
 
-    Private Sub Button7_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4.MouseEnter
+    Private Sub Button4_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4.MouseEnter
         If lightoff = 1 Then Timer1.Enabled = True
         button = "laugh"
     End Sub
