@@ -403,13 +403,13 @@ L0:     EULA1.RichTextBox1.LoadFile("EULA.rtf")
     ''' "." 1.4, "Yes" and "No" 3/7 ≈ 0.43, and anything else 0.1.
     ''' </summary>
     Private Function ODDS(ByVal letter) As Object
-        Dim jitter As Single
-        jitter = 3
+        Dim digitodds As Single
+        digitodds = 3
         Select Case letter
             Case "Yes"
-                Return jitter / 7
+                Return digitodds / 7
             Case "No"
-                Return jitter / 7
+                Return digitodds / 7
             Case "A"
                 Return 8.167
             Case "B"
@@ -463,25 +463,25 @@ L0:     EULA1.RichTextBox1.LoadFile("EULA.rtf")
             Case "Z"
                 Return 0.074
             Case "1"
-                Return jitter
+                Return digitodds
             Case "2"
-                Return jitter
+                Return digitodds
             Case "3"
-                Return jitter
+                Return digitodds
             Case "4"
-                Return jitter
+                Return digitodds
             Case "5"
-                Return jitter
+                Return digitodds
             Case "6"
-                Return jitter
+                Return digitodds
             Case "7"
-                Return jitter
+                Return digitodds
             Case "8"
-                Return jitter
+                Return digitodds
             Case "9"
-                Return jitter
+                Return digitodds
             Case "0"
-                Return jitter
+                Return digitodds
             Case " "
                 Return 12
             Case "."
